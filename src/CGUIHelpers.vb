@@ -51,7 +51,7 @@ Public Class CGUIHelpers
         As Integer
 
     'Set windows theme. Use SetWindowTheme(c.Handle, "Explorer", Nothing)
-    Private Declare Function SetWindowTheme Lib "uxtheme.dll" (ByVal HWnd As IntPtr, ByVal SubAppName As String, ByVal SubIdList As String) As Integer
+    Private Declare Function SetWindowTheme Lib "uxtheme.dll" (ByVal HWnd As IntPtr, <MarshalAs(UnmanagedType.LPWStr)> ByVal SubAppName As String, <MarshalAs(UnmanagedType.LPWStr)> ByVal SubIdList As String) As Integer
 
     'Get windows theme.
     Private Declare Function GetWindowTheme Lib "uxtheme.dll" (ByVal HWnd As IntPtr) As IntPtr

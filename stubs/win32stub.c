@@ -31,7 +31,7 @@ static struct window *find(void *hwnd)
     return windows = w;
 }
 
-int SetWindowTheme(void *hwnd, const char *subApp, const char *idList)
+int SetWindowTheme(void *hwnd, const uint16_t *subApp, const uint16_t *idList)
 {
     find(hwnd)->unthemed = subApp && idList && !*subApp && !*idList;
     return 0;
