@@ -208,11 +208,11 @@ Public Class CGUIHelpers
 
         If strparts.Length = 3 Then
             ' With three parts alpha is 255, so "255,127,0" is the same opaque color as "#FF7F00".
-            Return System.Drawing.Color.FromArgb(listParams(0), CInt(listParams(1)), CInt(listParams(2)))
+            Return System.Drawing.Color.FromArgb(listParams(0), listParams(1), listParams(2))
         ElseIf strparts.Length = 4 Then
             ' With four parts the first is alpha; for example, "128,255,0,0" is half-transparent
             ' red.
-            Return System.Drawing.Color.FromArgb(listParams(0), CInt(listParams(1)), CInt(listParams(2)), CInt(listParams(3)))
+            Return System.Drawing.Color.FromArgb(listParams(0), listParams(1), listParams(2), listParams(3))
         Else
             Return Nothing
         End If
