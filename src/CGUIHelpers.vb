@@ -221,21 +221,19 @@ Public Class CGUIHelpers
     ''' <summary>Converts a configuration string (name,size) into a font.</summary>
     Public Shared Function FontFromConfiguration(ByVal aFontCfgString As String) As System.Drawing.Font
         ' A Nothing argument throws here. For example, "Arial,9" gives a 9 point Arial font.
-        Dim strData As String = aFontCfgString.Trim(), result As System.Drawing.Font
+        Dim strData As String = aFontCfgString.Trim()
         Dim strparts() As String = strData.Split(","c)
         ' The string needs exactly two parts with a numeric size; otherwise the result is Nothing.
         ' The size is parsed in the current culture, and a comma cannot serve as the decimal
         ' separator because it splits the parts.
         If strparts.Length = 2 AndAlso IsNumeric(strparts(1)) Then
-            Dim ex As Exception
             Try
                 ' The constructor throws for a size of 0 or less, which ends in Nothing. An
                 ' unknown family name does not throw; it falls back to a default family.
-                result = New System.Drawing.Font(strparts(0), CType(strparts(1), Single))
-            Catch ex
+                Return New System.Drawing.Font(strparts(0), CType(strparts(1), Single))
+            Catch ex As Exception
                 Return Nothing
             End Try
-            Return result
         End If
         Return Nothing
     End Function
