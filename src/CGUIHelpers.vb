@@ -4,7 +4,7 @@ Imports System.Runtime.InteropServices
 ''' Helper class for the GUI 
 ''' </summary>
 Public Class CGUIHelpers
-#Region "Trace Constants"
+#Region "Win32 Structures"
     ''' <summary>
     ''' The fields must stay in the order left, top, right, bottom to match the Win32 RECT layout
     ''' that SendMessage fills through the ByRef overload.
