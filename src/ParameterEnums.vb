@@ -1,12 +1,11 @@
 ''' <summary>
 ''' Entspricht der Nachricht 109: ValuesSourceStates
 ''' </summary>
-''' <remarks></remarks>
-''' <summary>
+''' <remarks>
 ''' Each member is a separate bit (1, 2, 4, 8, 16), so values combine. For example, Changed Or
 ''' Invalide is 6; test single states with And, not with =. No member is 0, so a zero value has no
 ''' name.
-''' </summary>
+''' </remarks>
 <Flags()>
 Public Enum ParameterState
     ''' <summary>
